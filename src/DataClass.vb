@@ -82,8 +82,8 @@ Public Class DataClass
 
     Private Function Schrijf(ByVal oItem As Object, ByVal oElement As XmlElement) As XmlElement
         For Each oProperty As Reflection.PropertyInfo In oItem.GetType().GetProperties()
-            Dim oWaarde As Object = oProperty.GetValue(oItem, Nothing)
-            If oWaarde IsNot Nothing Then oElement.SetAttribute(oProperty.Name, oWaarde.ToString())
+            ' A property still Nothing is written as empty text.
+            oElement.SetAttribute(oProperty.Name, "" & oProperty.GetValue(oItem, Nothing))
         Next
         Return oElement
     End Function

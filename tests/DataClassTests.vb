@@ -28,7 +28,7 @@ Public Class DataClassTests
         Dim cGelezen As Collection = oDataClass.OphalenAntwoorden(sFilenaam)
         Assert.Equal(2, cGelezen.Count)
         Assert.Equal(0S, cGelezen(1).VraagNummer)
-        Assert.Null(cGelezen(1).Wie)
+        Assert.Equal("", cGelezen(1).Wie)
         Dim oGelezenAntwoord As AntwoordClass = cGelezen(2)
         Assert.Equal(4S, oGelezenAntwoord.VraagNummer)
         Assert.True(oGelezenAntwoord.VraagAntwoord)
