@@ -48,6 +48,7 @@ Partial Class Rapportage
         Me.TextBoxRapport.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBoxRapport.Size = New System.Drawing.Size(1388, 920)
         Me.TextBoxRapport.TabIndex = 2
+        Me.TextBoxRapport.TabStop = False
         '
         'Rapportage
         '
