@@ -240,6 +240,8 @@ Public Class Actieplan
 
         ShowDatagrid()
 
+        If dsDataset Is Nothing Then Exit Sub
+
         VulDeVelden()
 
         bDatumAangepast = False
@@ -443,7 +445,15 @@ Public Class Actieplan
             oVraagClass = Nothing
             cVragen = Nothing
 
-        Catch
+        Catch ex As Exception
+            ' With no grid to show or save, say why and leave only the way back open.
+            LabelAspect.Text = "Het actieplan kan niet worden getoond."
+            LabelAdvies.Text = ex.Message
+            CheckBox1.Enabled = False
+            TextBox1.Enabled = False
+            DateTimePicker1.Enabled = False
+            DataGrid1.Enabled = False
+            ButtonVerder.Enabled = False
         End Try
 
     End Sub
