@@ -169,7 +169,7 @@ Public Class Actieplan
         Dim oAntwoordClass As New AntwoordClass
         Dim oRIEClass As New RIEclass
         Dim oDataClass As New DataClass
-        Dim loopCounter As Boolean = False
+        Dim bWieAangepast As Boolean = False
 
         cVragenCollection = cVragen
         cAntwoordCollection = cAntwoorden
@@ -186,7 +186,7 @@ Public Class Actieplan
 
                         If oAntwoordClass.Wie <> TextBox1.Text Then
                             oAntwoordClass.Wie = TextBox1.Text
-                            loopCounter = True
+                            bWieAangepast = True
                         End If
 
                         ' Gereed is overwritten on every save, even when the box was not touched.
@@ -195,7 +195,7 @@ Public Class Actieplan
                         ' A date is written only when the picker was left or the person changed.
                         ' This keeps an untouched row's date empty instead of storing the picker's
                         ' default.
-                        If bDatumAangepast = True Or loopCounter = True Then
+                        If bDatumAangepast = True Or bWieAangepast = True Then
                             Dim datum As Date = DateTimePicker1.Value
                             oAntwoordClass.Datum = datum.ToString("yyyyMMdd")
                         End If

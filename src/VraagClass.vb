@@ -13,7 +13,7 @@ Public Class VraagClass
     ''' Defaults to False until set. MemoOmschrijving is kept separately and is not cleared when
     ''' this is False.
     ''' </summary>
-    Private iMemoNodig As Boolean
+    Private bMemoNodig As Boolean
     Private sMemoOmschrijving As String                                     'Memo aanvullende informatie
     Private sImages As String
     ''' <summary>
@@ -90,10 +90,10 @@ Public Class VraagClass
     End Property
     Public Property MemoNodig() As Boolean
         Get
-            MemoNodig = iMemoNodig
+            MemoNodig = bMemoNodig
         End Get
         Set(ByVal Value As Boolean)
-            iMemoNodig = Value
+            bMemoNodig = Value
         End Set
     End Property
     Public Property MemoOmschrijving() As String
