@@ -50,10 +50,8 @@ Public Class Actieplan
 
         OpslaanInvoer()
 
-        Dim fRapportage As New MDIForm
-        fRapportage = fMDI
-        fRapportage.Filenaam = sFilenaam
-        fRapportage.Command(6)
+        fMDI.Filenaam = sFilenaam
+        fMDI.Command(6)
         Me.Close()
 
     End Sub
@@ -81,21 +79,13 @@ Public Class Actieplan
     Private Sub VulDeVelden()
 
         Dim oVraagClass As New VraagClass
-        Dim cVragenCollection As New Collection
-        Dim cAntwoordCollection As New Collection
         Dim oAntwoordClass As New AntwoordClass
 
-        cVragenCollection = cVragen
-        cAntwoordCollection = cAntwoorden
-        Dim dsTemp As New DataSet
-        ' This is the same DataSet the grid is bound to, so writing its rows updates the grid
-        ' directly.
-        dsTemp = dsDataset
         Dim iRegel As Int16 = 0
 
-        For Each oAntwoordClass In cAntwoordCollection
+        For Each oAntwoordClass In cAntwoorden
 
-            oVraagClass = cVragenCollection.Item(oAntwoordClass.VraagNummer)
+            oVraagClass = cVragen.Item(oAntwoordClass.VraagNummer)
 
             If oVraagClass.RisicoBijAntwoord <> "" Then
                 If oVraagClass.RisicoBijAntwoord = oAntwoordClass.VraagAntwoord Then
@@ -106,7 +96,7 @@ Public Class Actieplan
 
                         ' Items 3, 4 and 5 are the Wie, Start datum and Gereed columns, by the
                         ' order ShowDatagrid adds them.
-                        dsTemp.Tables(0).Rows(iHuidigeRegel).Item(3) = oAntwoordClass.Wie
+                        dsDataset.Tables(0).Rows(iHuidigeRegel).Item(3) = oAntwoordClass.Wie
 
                         Dim sBestaandeDatum As String
 
@@ -116,7 +106,7 @@ Public Class Actieplan
                             ' Datum is stored as yyyyMMdd. Characters 7-8, 5-6 and 1-4 are
                             ' rearranged into dd-MM-yyyy.
                             DateTimePicker1.Value = CDate(Mid(sBestaandeDatum, 7, 2) & "-" & Mid(sBestaandeDatum, 5, 2) & "-" & Mid(sBestaandeDatum, 1, 4))
-                            dsTemp.Tables(0).Rows(iHuidigeRegel).Item(4) = Mid(sBestaandeDatum, 7, 2) & "-" & Mid(sBestaandeDatum, 5, 2) & "-" & Mid(sBestaandeDatum, 1, 4)
+                            dsDataset.Tables(0).Rows(iHuidigeRegel).Item(4) = Mid(sBestaandeDatum, 7, 2) & "-" & Mid(sBestaandeDatum, 5, 2) & "-" & Mid(sBestaandeDatum, 1, 4)
                         Else
                             ' When no date is stored yet, the picker shows today. That date is
                             ' only stored once the picker is left or Wie changes.
@@ -133,10 +123,10 @@ Public Class Actieplan
 
                         If oAntwoordClass.Gereed <> "" Then
                             CheckBox1.Checked = oAntwoordClass.Gereed
-                            dsTemp.Tables(0).Rows(iHuidigeRegel).Item(5) = oAntwoordClass.Gereed
+                            dsDataset.Tables(0).Rows(iHuidigeRegel).Item(5) = oAntwoordClass.Gereed
                         Else
                             CheckBox1.Checked = False
-                            dsTemp.Tables(0).Rows(iHuidigeRegel).Item(5) = "False"
+                            dsDataset.Tables(0).Rows(iHuidigeRegel).Item(5) = "False"
                         End If
 
                     End If
@@ -148,10 +138,8 @@ Public Class Actieplan
 
         Next oAntwoordClass
 
-        cAntwoordCollection = Nothing
         oAntwoordClass = Nothing
         oVraagClass = Nothing
-        cVragenCollection = Nothing
 
     End Sub
 
@@ -161,23 +149,16 @@ Public Class Actieplan
     ''' </summary>
     Private Sub OpslaanInvoer()
 
-        Dim cVragenCollection As New Collection
-        Dim cAntwoordCollection As New Collection
         Dim cTempAntwoordCollection As New Collection
         Dim iRegel As Int16 = 0
         Dim oVraagClass As New VraagClass
         Dim oAntwoordClass As New AntwoordClass
-        Dim oRIEClass As New RIEclass
         Dim oDataClass As New DataClass
         Dim bWieAangepast As Boolean = False
 
-        cVragenCollection = cVragen
-        cAntwoordCollection = cAntwoorden
-        oRIEClass = Me.oRIEClass
+        For Each oAntwoordClass In cAntwoorden
 
-        For Each oAntwoordClass In cAntwoordCollection
-
-            oVraagClass = cVragenCollection.Item(oAntwoordClass.VraagNummer)
+            oVraagClass = cVragen.Item(oAntwoordClass.VraagNummer)
 
             If oVraagClass.RisicoBijAntwoord <> "" Then
                 If oVraagClass.RisicoBijAntwoord = oAntwoordClass.VraagAntwoord Then
@@ -196,8 +177,7 @@ Public Class Actieplan
                         ' This keeps an untouched row's date empty instead of storing the picker's
                         ' default.
                         If bDatumAangepast = True Or bWieAangepast = True Then
-                            Dim datum As Date = DateTimePicker1.Value
-                            oAntwoordClass.Datum = datum.ToString("yyyyMMdd")
+                            oAntwoordClass.Datum = DateTimePicker1.Value.ToString("yyyyMMdd")
                         End If
 
                     End If
@@ -215,18 +195,13 @@ Public Class Actieplan
 
         bDatumAangepast = False
 
-        Dim sPeil As String
-
-        sPeil = oDataClass.OpslaanRIEenAntwoorden(oRIEClass, cTempAntwoordCollection, sFilenaam)
+        oDataClass.OpslaanRIEenAntwoorden(oRIEClass, cTempAntwoordCollection, sFilenaam)
 
         cAntwoorden = cTempAntwoordCollection
 
-        cAntwoordCollection = Nothing
         oAntwoordClass = Nothing
         oVraagClass = Nothing
-        cVragenCollection = Nothing
         cTempAntwoordCollection = Nothing
-        oRIEClass = Nothing
         oDataClass = Nothing
 
 
@@ -257,26 +232,20 @@ Public Class Actieplan
     Private Sub UpdateDatagrid()
 
         Dim oVraagClass As New VraagClass
-        Dim cVragenCollection As New Collection
-        Dim cAntwoordCollection As New Collection
         Dim oAntwoordClass As New AntwoordClass
 
-        cVragenCollection = cVragen
-        cAntwoordCollection = cAntwoorden
-        Dim dsTemp As New DataSet
-        dsTemp = dsDataset
         Dim iRegel As Int16 = 0
 
-        For Each oAntwoordClass In cAntwoordCollection
+        For Each oAntwoordClass In cAntwoorden
 
-            oVraagClass = cVragenCollection.Item(oAntwoordClass.VraagNummer)
+            oVraagClass = cVragen.Item(oAntwoordClass.VraagNummer)
 
             If oVraagClass.RisicoBijAntwoord <> "" Then
                 If oVraagClass.RisicoBijAntwoord = oAntwoordClass.VraagAntwoord Then
 
                     If iRegel = iHuidigeRegel Then
 
-                        dsTemp.Tables(0).Rows(iHuidigeRegel).Item(3) = oAntwoordClass.Wie
+                        dsDataset.Tables(0).Rows(iHuidigeRegel).Item(3) = oAntwoordClass.Wie
 
                         Dim sBestaandeDatum As String
 
@@ -285,13 +254,13 @@ Public Class Actieplan
                         If sBestaandeDatum <> "" Then
                             ' yyyyMMdd is turned into dd-MM-yyyy, the same text ShowDatagrid puts
                             ' in the Start datum column.
-                            dsTemp.Tables(0).Rows(iHuidigeRegel).Item(4) = Mid(sBestaandeDatum, 7, 2) & "-" & Mid(sBestaandeDatum, 5, 2) & "-" & Mid(sBestaandeDatum, 1, 4)
+                            dsDataset.Tables(0).Rows(iHuidigeRegel).Item(4) = Mid(sBestaandeDatum, 7, 2) & "-" & Mid(sBestaandeDatum, 5, 2) & "-" & Mid(sBestaandeDatum, 1, 4)
                         End If
 
                         If oAntwoordClass.Gereed <> "" Then
-                            dsTemp.Tables(0).Rows(iHuidigeRegel).Item(5) = oAntwoordClass.Gereed
+                            dsDataset.Tables(0).Rows(iHuidigeRegel).Item(5) = oAntwoordClass.Gereed
                         Else
-                            dsTemp.Tables(0).Rows(iHuidigeRegel).Item(5) = "False"
+                            dsDataset.Tables(0).Rows(iHuidigeRegel).Item(5) = "False"
                         End If
 
                     End If
@@ -303,10 +272,8 @@ Public Class Actieplan
 
         Next oAntwoordClass
 
-        cAntwoordCollection = Nothing
         oAntwoordClass = Nothing
         oVraagClass = Nothing
-        cVragenCollection = Nothing
 
 
     End Sub
@@ -317,20 +284,13 @@ Public Class Actieplan
     ''' </summary>
     Private Sub ShowDatagrid()
 
-        Dim oRIEClass As New RIEclass
-        Dim cAntwoorden As New Collection
         Dim oAntwoordClass As New AntwoordClass
         Dim oDataClass As New DataClass
         Dim oVraagClass As New VraagClass
-        Dim cVragen As New Collection
 
         oRIEClass = oDataClass.OphalenRIE(sFilenaam)
 
         cAntwoorden = oDataClass.OphalenAntwoorden(sFilenaam)
-
-        Me.cAntwoorden = cAntwoorden
-
-        Me.oRIEClass = oRIEClass
 
         Dim row As DataRow
         Dim table As New DataTable("Actieplan")
@@ -365,12 +325,10 @@ Public Class Actieplan
             column.DefaultValue = False
             table.Columns.Add(column)
 
-            Dim checkBox As New CheckBox
+            Dim bGereed As Boolean
 
             ' The question list is chosen by both RIE type fields joined together.
             cVragen = oDataClass.HaalVragenOp(oRIEClass.TypeBedrijvenOfLandlords & oRIEClass.TypeVragenLijst)
-
-            Me.cVragen = cVragen
 
             For Each oAntwoordClass In cAntwoorden
 
@@ -380,9 +338,9 @@ Public Class Actieplan
                     If oVraagClass.RisicoBijAntwoord = oAntwoordClass.VraagAntwoord Then
 
                         If oAntwoordClass.Gereed <> "" Then
-                            checkBox.Checked = oAntwoordClass.Gereed
+                            bGereed = oAntwoordClass.Gereed
                         Else
-                            checkBox.Checked = False
+                            bGereed = False
                         End If
 
                         row = table.NewRow
@@ -411,7 +369,7 @@ Public Class Actieplan
                             row("Start datum") = ""
                         End If
 
-                        row("Gereed") = checkBox.Checked
+                        row("Gereed") = bGereed
 
                         table.Rows.Add(row)
 
@@ -421,7 +379,6 @@ Public Class Actieplan
             Next
 
             Dim ds As New DataSet
-            ds = New DataSet
             ds.Tables.Add(table)
             DataGrid1.SetDataBinding(ds, "Actieplan")
 
@@ -438,12 +395,9 @@ Public Class Actieplan
 
             ds = Nothing
             table = Nothing
-            oRIEClass = Nothing
-            cAntwoorden = Nothing
             oAntwoordClass = Nothing
             oDataClass = Nothing
             oVraagClass = Nothing
-            cVragen = Nothing
 
         Catch ex As Exception
             ' With no grid to show or save, say why and leave only the way back open.
@@ -460,9 +414,7 @@ Public Class Actieplan
 
     Private Sub ButtonAnnuleren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAnnuleren.Click
 
-        Dim fOverzichtRIEs As New MDIForm
-        fOverzichtRIEs = fMDI
-        fOverzichtRIEs.Command(4)
+        fMDI.Command(4)
         Me.Close()
 
     End Sub
